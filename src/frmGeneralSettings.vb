@@ -64,7 +64,7 @@ Public Class frmGeneralSettings
         Dim browseresult As DialogResult = fClient.ShowDialog
 
         If browseresult = Windows.Forms.DialogResult.OK Then
-            txtDataLocation.Text = fClient.SelectedPath
+            txtDataLocation.Text = fClient.SelectedPath.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
         End If
 
     End Sub

@@ -4,6 +4,10 @@
 Partial Public Class rptPotLabels7
     Inherits GrapeCity.ActiveReports.SectionReport
 
+    Public Sub New()
+        InitializeComponent()
+    End Sub
+
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
         End If

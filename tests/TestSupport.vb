@@ -1,0 +1,108 @@
+Imports System.Reactive.Subjects
+Imports Intuit.RSG.AddonContracts
+Imports Intuit.RSG.AddonContracts.DataContract
+Imports Intuit.RSG.AddonContracts.Host
+
+' The settings, the cache and the licence flag are shared by the whole add-on, so the tests run
+' one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
+''' <summary>
+''' The buttons and workers write to standard output when finalized, which fails once the runner
+''' has closed it, so what a test made is finalized when the test ends.
+''' </summary>
+Public MustInherit Class FinalizedAfterEachTest
+    Implements IDisposable
+
+    Public Sub Dispose() Implements IDisposable.Dispose
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
+    End Sub
+End Class
+
+Module TestSupport
+
+    ''' <summary>
+    ''' Points the add-on at an empty temp folder (the first time, before APP_Config is touched)
+    ''' and writes a config of defaults with the given settings changed.
+    ''' </summary>
+    Public Sub Reset(ParamArray settings As String())
+        If Not GalviBex.APP_Common.AppDataPath.StartsWith(IO.Path.GetTempPath) Then
+            GalviBex.APP_Common.AppDataPath = IO.Path.Combine(IO.Path.GetTempPath, "GalviBexTests" & Process.GetCurrentProcess.Id) & IO.Path.DirectorySeparatorChar
+        End If
+        If IO.Directory.Exists(GalviBex.APP_Common.AppDataPath) Then IO.Directory.Delete(GalviBex.APP_Common.AppDataPath, True)
+        GalviBex.APP_Config.ValidateAppConfig()
+        For i As Integer = 0 To settings.Length - 1 Step 2
+            GalviBex.APP_Config.setAppSetting(settings(i), settings(i + 1))
+        Next
+    End Sub
+
+    Public Function Query(ByVal sql As String) As Object
+        Using conn As New SQLiteConnection("Data Source=" & GalviBex.APP_Common.AppDataPath & "GalviBex.db")
+            conn.Open()
+            Using command As New SQLiteCommand(sql, conn)
+                Return command.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+
+    Public Function Entity(ByVal schemaType As POSSchemaType, ParamArray fields As Object()) As POSEntity
+        Dim result As New POSEntity(schemaType)
+        For i As Integer = 0 To fields.Length - 1 Step 2
+            result.Fields(fields(i)) = fields(i + 1)
+        Next
+        Return result
+    End Function
+
+    ''' <summary>What the action writes to standard output.</summary>
+    Public Function Output(ByVal action As Action) As String
+        Dim writer As New IO.StringWriter
+        Dim original As IO.TextWriter = Console.Out
+        Console.SetOut(writer)
+        Try
+            action()
+        Finally
+            Console.SetOut(original)
+        End Try
+        Return writer.ToString
+    End Function
+
+End Module
+
+''' <summary>
+''' A host service over a list of entities: two garden departments, two items and a voucher.
+''' </summary>
+Class TestService
+    Implements IPOSService
+
+    Public ReadOnly Selected As New Subject(Of IPOSEntityReader)
+    Public ReadOnly Changed As New Subject(Of IPOSEntityReader)
+    Public ReadOnly Entities As New List(Of POSEntity) From {
+        Entity(POSSchemaType.Department, "ListID", "D1", "DeptCode", "GRD", "DeptName", "Garden"),
+        Entity(POSSchemaType.Department, "ListID", "D2", "DeptCode", "TLS", "DeptName", "Tools"),
+        Entity(POSSchemaType.Inventory, "ListID", "I1", "ItemNumber", 42, "Desc1", "Blue Pot", "Price1", 12.5, "DepartmentListID", "D1", "TimeModified", Now.AddDays(-1)),
+        Entity(POSSchemaType.Inventory, "ListID", "I2", "ItemNumber", 7, "Desc1", "Hand Trowel", "Price1", 8, "DepartmentListID", "D2", "TimeModified", Now.AddDays(-1))}
+    Public ReadOnly Voucher As POSEntity = Entity(POSSchemaType.AccountsPayableBill)
+
+    Public Sub New()
+        Voucher.Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I1", "Qty", 2))
+        Voucher.Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I2", "Qty", 1))
+    End Sub
+
+    Public ReadOnly Property WhenDocumentSelected As IObservable(Of IPOSEntityReader) Implements IPOSService.WhenDocumentSelected
+        Get
+            Return Selected
+        End Get
+    End Property
+
+    Public ReadOnly Property WhenDocumentChanged As IObservable(Of IPOSEntityReader) Implements IPOSService.WhenDocumentChanged
+        Get
+            Return Changed
+        End Get
+    End Property
+
+    Public Function GetEntities(schemaType As POSSchemaType, modifiedSince As Date) As IEnumerable(Of IPOSEntityReader) Implements IPOSService.GetEntities
+        Return Entities.Where(Function(e) e.SchemaType = schemaType AndAlso (e.GetValue("TimeModified") Is Nothing OrElse e.GetValue("TimeModified") > modifiedSince))
+    End Function
+
+End Class
