@@ -1,7 +1,6 @@
 Imports Intuit.RSG.AddonContracts
 
 Public Class AddonTests
-    Inherits FinalizedAfterEachTest
 
     <Fact>
     Public Sub RefusedLicenceLeavesTheFlagFalse()
@@ -9,6 +8,9 @@ Public Class AddonTests
         GalviBex.APP_Globals.LicenceIsValid = False
 
         Dim button As New GalviBex.HomeSideButton
+        ' The licensing events keep the button alive to the end, when its finalizer would write to a
+        ' standard output that the runner has already finalized.
+        GC.SuppressFinalize(button)
 
         Assert.False(GalviBex.APP_Globals.LicenceIsValid)
         Assert.True(IO.File.Exists(GalviBex.APP_Common.AppDataPath & "GalviBex.db"))

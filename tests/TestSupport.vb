@@ -7,19 +7,6 @@ Imports Intuit.RSG.AddonContracts.Host
 ' one at a time.
 <Assembly: CollectionBehavior(DisableTestParallelization:=True)>
 
-''' <summary>
-''' The buttons and workers write to standard output when finalized, which fails once the runner
-''' has closed it, so what a test made is finalized when the test ends.
-''' </summary>
-Public MustInherit Class FinalizedAfterEachTest
-    Implements IDisposable
-
-    Public Sub Dispose() Implements IDisposable.Dispose
-        GC.Collect()
-        GC.WaitForPendingFinalizers()
-    End Sub
-End Class
-
 Module TestSupport
 
     ''' <summary>
