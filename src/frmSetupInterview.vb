@@ -5,6 +5,9 @@
 Public Class frmSetupInterview
 
     Private Sub frmSetupInterview_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Load
+        ' Under Mono, showing this form as a dialog disables every other open form, the settings
+        ' panel inside it too.
+        GeneralSettings.Enabled = True
         cmbLabelStyle.Items.AddRange(frmSelectItems.LabelStyles.Select(Function(style) style.Name).ToArray)
         cmbLabelStyle.SelectedIndex = CInt(APP_Config.getAppSetting("LabelStyle"))
     End Sub
