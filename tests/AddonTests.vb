@@ -8,9 +8,6 @@ Public Class AddonTests
         GalviBex.APP_Globals.LicenceIsValid = False
 
         Dim button As New GalviBex.HomeSideButton
-        ' The licensing events keep the button alive to the end, when its finalizer would write to a
-        ' standard output that the runner has already finalized.
-        GC.SuppressFinalize(button)
 
         Assert.False(GalviBex.APP_Globals.LicenceIsValid)
         Assert.True(IO.File.Exists(GalviBex.APP_Common.AppDataPath & "GalviBex.db"))
@@ -20,7 +17,7 @@ Public Class AddonTests
     Public Sub ItemListWorkerKeepsTheLastInventoryItemSelected()
         Reset()
         GalviBex.APP_Globals.LicenceIsValid = True
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
         Dim worker As New GalviBex.ItemListWorker(service)
 
         service.Selected.OnNext(service.Entities(3))
@@ -35,15 +32,31 @@ Public Class AddonTests
     Public Sub VoucherWorkerKeepsTheLastVoucherChanged()
         Reset()
         GalviBex.APP_Globals.LicenceIsValid = True
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
         Dim worker As New GalviBex.VoucherWorker(service)
 
-        service.Changed.OnNext(service.Voucher)
+        service.Changed.OnNext(service.Entities(4))
         service.Changed.OnNext(service.Entities(2))
         service.Selected.OnNext(Entity(POSSchemaType.AccountsPayableBill))
 
-        Assert.Same(service.Voucher, GalviBex.APP_Globals._VoucherEntity)
+        Assert.Same(service.Entities(4), GalviBex.APP_Globals._VoucherEntity)
         worker.Dispose()
+    End Sub
+
+    <Fact>
+    Public Sub HostComposesFiveAccessPointsAndTwoWorkers()
+        Reset()
+        GalviBex.APP_Globals.LicenceIsValid = True
+        Dim service As PosHost.StoreService = TestStore()
+
+        Using addon As New PosHost.AddonParts(service)
+            Assert.Equal({"Accounting SideButton", "Accounting WantToButton", "Home POSAdmin", "Inventory POSAdmin", "Inventory WantToButton"},
+                         addon.AccessPoints.Select(Function(part) part.Metadata("Area").ToString & " " & part.Metadata("AccessPoint").ToString).OrderBy(Function(name) name))
+            Assert.Equal({"Accounting", "Inventory"}, addon.Workers.Select(Function(part) part.Metadata("Area").ToString).OrderBy(Function(name) name))
+
+            service.Selected.OnNext(service.Entities(3))
+            Assert.Same(service.Entities(3), GalviBex.APP_Globals._SelectedItemListEntity)
+        End Using
     End Sub
 
 End Class

@@ -18,7 +18,7 @@ Public Class SelectItemsTests
     <Fact>
     Public Sub InventoryItemIsPrinted()
         Reset("FirstRun", "False", "CompanyName", "Acme Garden", "LabelStyle", "4")
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
 
         Dim text As String = Printed(Opened(New frmSelectItems(service.Entities(2), service)))
 
@@ -33,15 +33,15 @@ Public Class SelectItemsTests
     <Fact>
     Public Sub VoucherLinesArePrintedOncePerUnitOrOncePerLine()
         Reset("FirstRun", "False", "LastPrintedLabel", "rptBasicTag")
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
 
-        Dim text As String = Printed(Opened(New frmSelectItems(service.Voucher, service, POSArea.Accounting)))
+        Dim text As String = Printed(Opened(New frmSelectItems(service.Entities(4), service, POSArea.Accounting)))
         Assert.Equal(3, Regex.Matches(text, "^Page ", RegexOptions.Multiline).Count)
         Assert.Equal(2, Regex.Matches(text, "lblDesc1: Blue Pot").Count)
         Assert.Contains("lblDesc1: Hand Trowel", text)
 
         APP_Config.setAppSetting("ForceOnlyOneQty", "True")
-        text = Printed(Opened(New frmSelectItems(service.Voucher, service, POSArea.Accounting)))
+        text = Printed(Opened(New frmSelectItems(service.Entities(4), service, POSArea.Accounting)))
         Assert.Equal(1, Regex.Matches(text, "lblDesc1: Blue Pot").Count)
         Assert.Contains("lblDesc1: Hand Trowel", text)
     End Sub
@@ -49,7 +49,7 @@ Public Class SelectItemsTests
     <Fact>
     Public Sub SyncTakesTheItemsChangedSinceTheLastSync()
         Reset("FirstRun", "False")
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
         Dim start As String = APP_Common.FormatQBPOSTextDate(Now.AddSeconds(-1))
 
         Opened(New frmSelectItems(Nothing, service)).Close()
@@ -66,7 +66,7 @@ Public Class SelectItemsTests
     <Fact>
     Public Sub SearchFindsByItemNumberOrDescriptionAndAddsTheOneChosen()
         Reset("FirstRun", "False", "PreselectFromItemList", "False")
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
         Dim screen As frmSelectItems = Opened(New frmSelectItems(service.Entities(2), service))
         Assert.Equal(0, screen.dgvItems.Rows.Count)
 
@@ -84,8 +84,8 @@ Public Class SelectItemsTests
     <Fact>
     Public Sub DepartmentFiltersKeepOnlyItemsOfTheirDepartments()
         Reset("FirstRun", "False", "DepartmentFilters", "TLS|XYZ")
-        Dim service As New TestService
-        Dim screen As frmSelectItems = Opened(New frmSelectItems(service.Voucher, service, POSArea.Accounting))
+        Dim service As PosHost.StoreService = TestStore()
+        Dim screen As frmSelectItems = Opened(New frmSelectItems(service.Entities(4), service, POSArea.Accounting))
         Assert.Equal(1, screen.dgvItems.Rows.Count)
 
         screen.txtSearch.Text = "o"
@@ -102,7 +102,7 @@ Public Class SelectItemsTests
             image.Save(logo)
         End Using
         Reset("FirstRun", "False", "EnforcePageSize", "True", "PrintALU", "True", "LogoLocation", logo)
-        Dim service As New TestService
+        Dim service As PosHost.StoreService = TestStore()
 
         For Each style As Type In frmSelectItems.LabelStyles
             Dim screen As frmSelectItems = Opened(New frmSelectItems(service.Entities(2), service))

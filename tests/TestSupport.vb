@@ -1,7 +1,5 @@
-Imports System.Reactive.Subjects
 Imports Intuit.RSG.AddonContracts
 Imports Intuit.RSG.AddonContracts.DataContract
-Imports Intuit.RSG.AddonContracts.Host
 
 ' The settings, the cache and the licence flag are shared by the whole add-on, so the tests run
 ' one at a time.
@@ -15,6 +13,9 @@ Module TestSupport
     ''' </summary>
     Public Sub Reset(ParamArray settings As String())
         If Not GalviBex.APP_Common.AppDataPath.StartsWith(IO.Path.GetTempPath) Then
+            ' The buttons and workers write to standard output when finalized, which may come after
+            ' the runner's output is finalized at the end.
+            Console.SetOut(IO.TextWriter.Null)
             GalviBex.APP_Common.AppDataPath = IO.Path.Combine(IO.Path.GetTempPath, "GalviBexTests" & Process.GetCurrentProcess.Id) & IO.Path.DirectorySeparatorChar
         End If
         If IO.Directory.Exists(GalviBex.APP_Common.AppDataPath) Then IO.Directory.Delete(GalviBex.APP_Common.AppDataPath, True)
@@ -41,6 +42,23 @@ Module TestSupport
         Return result
     End Function
 
+    ''' <summary>
+    ''' The store of the stand-in host with two departments (0, 1), two items (2, 3) and a voucher
+    ''' (4) for two of the first item and one of the second.
+    ''' </summary>
+    Public Function TestStore() As PosHost.StoreService
+        Dim store As New PosHost.StoreService
+        store.Entities.AddRange({
+            Entity(POSSchemaType.Department, "ListID", "D1", "DeptCode", "GRD", "DeptName", "Garden"),
+            Entity(POSSchemaType.Department, "ListID", "D2", "DeptCode", "TLS", "DeptName", "Tools"),
+            Entity(POSSchemaType.Inventory, "ListID", "I1", "ItemNumber", 42, "Desc1", "Blue Pot", "Price1", 12.5, "DepartmentListID", "D1", "TimeModified", Now.AddDays(-1)),
+            Entity(POSSchemaType.Inventory, "ListID", "I2", "ItemNumber", 7, "Desc1", "Hand Trowel", "Price1", 8, "DepartmentListID", "D2", "TimeModified", Now.AddDays(-1)),
+            Entity(POSSchemaType.AccountsPayableBill)})
+        store.Entities(4).Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I1", "Qty", 2))
+        store.Entities(4).Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I2", "Qty", 1))
+        Return store
+    End Function
+
     ''' <summary>What the action writes to standard output.</summary>
     Public Function Output(ByVal action As Action) As String
         Dim writer As New IO.StringWriter
@@ -55,41 +73,3 @@ Module TestSupport
     End Function
 
 End Module
-
-''' <summary>
-''' A host service over a list of entities: two garden departments, two items and a voucher.
-''' </summary>
-Class TestService
-    Implements IPOSService
-
-    Public ReadOnly Selected As New Subject(Of IPOSEntityReader)
-    Public ReadOnly Changed As New Subject(Of IPOSEntityReader)
-    Public ReadOnly Entities As New List(Of POSEntity) From {
-        Entity(POSSchemaType.Department, "ListID", "D1", "DeptCode", "GRD", "DeptName", "Garden"),
-        Entity(POSSchemaType.Department, "ListID", "D2", "DeptCode", "TLS", "DeptName", "Tools"),
-        Entity(POSSchemaType.Inventory, "ListID", "I1", "ItemNumber", 42, "Desc1", "Blue Pot", "Price1", 12.5, "DepartmentListID", "D1", "TimeModified", Now.AddDays(-1)),
-        Entity(POSSchemaType.Inventory, "ListID", "I2", "ItemNumber", 7, "Desc1", "Hand Trowel", "Price1", 8, "DepartmentListID", "D2", "TimeModified", Now.AddDays(-1))}
-    Public ReadOnly Voucher As POSEntity = Entity(POSSchemaType.AccountsPayableBill)
-
-    Public Sub New()
-        Voucher.Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I1", "Qty", 2))
-        Voucher.Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I2", "Qty", 1))
-    End Sub
-
-    Public ReadOnly Property WhenDocumentSelected As IObservable(Of IPOSEntityReader) Implements IPOSService.WhenDocumentSelected
-        Get
-            Return Selected
-        End Get
-    End Property
-
-    Public ReadOnly Property WhenDocumentChanged As IObservable(Of IPOSEntityReader) Implements IPOSService.WhenDocumentChanged
-        Get
-            Return Changed
-        End Get
-    End Property
-
-    Public Function GetEntities(schemaType As POSSchemaType, modifiedSince As Date) As IEnumerable(Of IPOSEntityReader) Implements IPOSService.GetEntities
-        Return Entities.Where(Function(e) e.SchemaType = schemaType AndAlso (e.GetValue("TimeModified") Is Nothing OrElse e.GetValue("TimeModified") > modifiedSince))
-    End Function
-
-End Class
