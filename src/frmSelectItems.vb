@@ -140,7 +140,7 @@ Public Class frmSelectItems
         Next
     End Sub
 
-    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click, lstFoundItems.DoubleClick
+    Private Sub cmdAdd_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdAdd.Click
         If lstFoundItems.SelectedIndex >= 0 Then
             AddItems(New List(Of DataRow) From {_FoundItems(lstFoundItems.SelectedIndex)}, 1)
         End If
