@@ -81,7 +81,7 @@ Public Class SetupTests
                 If dialog Is Nothing Then Return
                 timer.Stop()
                 Dim tree As TreeView = dialog.Controls.OfType(Of TreeView).First
-                tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).First(Function(node) node.Text = name)
+                tree.SelectedNode = tree.Nodes(0).Nodes.Cast(Of TreeNode).FirstOrDefault(Function(node) node.Text = name)
                 dialog.Controls.OfType(Of Button).First(Function(button) button.Text = "OK").PerformClick()
             End Sub
         timer.Start()
