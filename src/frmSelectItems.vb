@@ -64,8 +64,9 @@ Public Class frmSelectItems
 
         ' A voucher's lines come with their quantities; an item from the item list comes once.
         If _area = POSArea.Accounting Then
+            Dim forceOnlyOneQty As Boolean = CBool(APP_Config.getAppSetting("ForceOnlyOneQty"))
             For Each line As IPOSEntityReader In CType(_entity, IPOSEntity).Lines
-                AddItems(ReadItems("ListID = @Value", line.GetValue("ListID")), If(CBool(APP_Config.getAppSetting("ForceOnlyOneQty")), 1, CInt(line.GetValue("Qty"))))
+                AddItems(ReadItems("ListID = @Value", line.GetValue("ListID")), If(forceOnlyOneQty, 1, CInt(line.GetValue("Qty"))))
             Next
         ElseIf _entity IsNot Nothing AndAlso CBool(APP_Config.getAppSetting("PreselectFromItemList")) Then
             AddItems(ReadItems("ListID = @Value", _entity.GetValue("ListID")), 1)
@@ -120,8 +121,15 @@ Public Class frmSelectItems
 
     Private Function IsInDepartmentFilters(ByVal item As DataRow) As Boolean
         If _DepartmentCodes.Length = 0 Then Return True
+        Dim department As IPOSEntityReader = DepartmentOf(item)
+        Return department IsNot Nothing AndAlso _DepartmentCodes.Contains(department.GetValue("DeptCode").ToString)
+    End Function
+
+    ''' <summary>The host's department of a cached item, or Nothing.</summary>
+    Private Function DepartmentOf(ByVal item As DataRow) As IPOSEntityReader
         Dim department As IPOSEntityReader = Nothing
-        Return _Departments.TryGetValue(item("DepartmentListID").ToString, department) AndAlso _DepartmentCodes.Contains(department.GetValue("DeptCode").ToString)
+        _Departments.TryGetValue(item("DepartmentListID").ToString, department)
+        Return department
     End Function
 
     Private Sub AddItems(ByVal items As List(Of DataRow), ByVal qty As Integer)
@@ -158,8 +166,7 @@ Public Class frmSelectItems
         Dim padLength As Integer = CInt(APP_Config.getAppSetting("BarcodePadLength"))
         For Each row As DataGridViewRow In dgvItems.Rows
             Dim item As DataRow = row.Tag
-            Dim department As IPOSEntityReader = Nothing
-            _Departments.TryGetValue(item("DepartmentListID").ToString, department)
+            Dim department As IPOSEntityReader = DepartmentOf(item)
             For i As Integer = 1 To CInt(row.Cells(colQty.Index).Value)
                 labels.Rows.Add(item("ItemNumber").ToString.PadLeft(padLength, "0"c), item("Desc1"), item("Desc2"),
                                 Val(item("Price1").ToString), Val(item("Price2").ToString), Val(item("Price3").ToString), Val(item("Price4").ToString), Val(item("Price5").ToString),
