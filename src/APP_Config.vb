@@ -212,7 +212,7 @@ Module APP_Config
                 If myReader.HasRows Then
                     If myReader.Read Then
                         'check version
-                        If 1.3 > CType(myReader("Version"), Double) Then
+                        If 1.3 > Double.Parse(myReader("Version").ToString, Globalization.CultureInfo.InvariantCulture) Then
                             NeedsToUpdate = True
                         End If
 
@@ -231,7 +231,7 @@ Module APP_Config
             ' Order matters: the current file is moved aside before CreateDatabase makes a fresh
             ' one, and UpdateDatabase then copies rows from the moved file.
             If NeedsToUpdate Then
-                RenameCurrentDatabase()
+                RenameCurrentDatabase(LocalDataBaseLoc)
                 CreateDatabase(LocalDataBaseLoc & DatabaseFileName)
                 UpdateDatabase(LocalDataBaseLoc & DatabaseFileName)
             End If
@@ -245,7 +245,7 @@ Module APP_Config
 
             APP_Common.WriteLog(" ---Common.TestDataBaseConnection() --- Calling Create Database Function ---" & ex.Message, POSLoggerSeverity.Info)
 
-            RenameCurrentDatabase()
+            RenameCurrentDatabase(LocalDataBaseLoc)
             Dim retVal As Boolean = CreateDatabase(LocalDataBaseLoc & DatabaseFileName)
             UpdateDatabase(LocalDataBaseLoc & DatabaseFileName)
 
@@ -259,10 +259,10 @@ Module APP_Config
     ''' Keeps a single backup. An earlier GalviBexOld.db is deleted because the rename fails if
     ''' the target exists.
     ''' </summary>
-    Private Sub RenameCurrentDatabase()
+    Private Sub RenameCurrentDatabase(ByVal LocalDataBaseLoc As String)
         Try
-            If My.Computer.FileSystem.FileExists(APP_Common.AppDataPath & "GalviBexOld.db") Then My.Computer.FileSystem.DeleteFile(APP_Common.AppDataPath & "GalviBexOld.db")
-            If My.Computer.FileSystem.FileExists(APP_Common.AppDataPath & DatabaseFileName) Then My.Computer.FileSystem.RenameFile(APP_Common.AppDataPath & DatabaseFileName, "GalviBexOld.db")
+            If My.Computer.FileSystem.FileExists(LocalDataBaseLoc & "GalviBexOld.db") Then My.Computer.FileSystem.DeleteFile(LocalDataBaseLoc & "GalviBexOld.db")
+            If My.Computer.FileSystem.FileExists(LocalDataBaseLoc & DatabaseFileName) Then My.Computer.FileSystem.RenameFile(LocalDataBaseLoc & DatabaseFileName, "GalviBexOld.db")
         Catch ex As Exception
             APP_Common.WriteLog(" ---Common.RenameCurrentDatabase() --- " & ex.Message, POSLoggerSeverity.Info)
         End Try
@@ -290,7 +290,7 @@ Module APP_Config
             'ATTACH
             sqlstr = "ATTACH DATABASE @OldDataPath AS OldData;"
             command.CommandText = sqlstr
-            command.Parameters.AddWithValue("@OldDataPath", APP_Common.AppDataPath & "GalviBexOld.db")
+            command.Parameters.AddWithValue("@OldDataPath", IO.Path.Combine(IO.Path.GetDirectoryName(LocalDataBaseLoc), "GalviBexOld.db"))
             command.ExecuteNonQuery()
         Catch ex As Exception
             APP_Common.WriteLog(" ---Common.UpdateDatabase ATTACH() --- " & ex.Message, POSLoggerSeverity.Info)
@@ -360,7 +360,7 @@ Module APP_Config
         strSQL.Append("TableName TEXT, ")
         strSQL.Append("StoreNumber INTEGER, ")
         strSQL.Append("LastSyncDate TEXT, UNIQUE (TableName, StoreNumber));")
-        isSchemaVersion = CreateTable(conn, strSQL.ToString)
+        isSyncHistory = CreateTable(conn, strSQL.ToString)
 
         strSQL = New StringBuilder
         strSQL.Append("CREATE TABLE Inventory( ")

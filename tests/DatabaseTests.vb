@@ -25,4 +25,32 @@ Public Class DatabaseTests
         Assert.True(IO.File.Exists(path & "GalviBexOld.db"))
     End Sub
 
+    <Fact>
+    Public Sub OutdatedDatabaseInTheDataLocationIsRebuiltThere()
+        Reset()
+        Dim location As String = GalviBex.APP_Common.AppDataPath & "Data" & IO.Path.DirectorySeparatorChar
+        IO.Directory.CreateDirectory(location)
+        GalviBex.APP_Config.CreateDatabase(location & "GalviBex.db")
+        Query("UPDATE Schema_Version SET Version = '1.2'", location)
+        Query("INSERT INTO Inventory (ListID, ItemNumber, Desc1) VALUES ('I1', 42, 'Blue Pot')", location)
+
+        Assert.True(GalviBex.APP_Config.TestDatabaseConnection(location))
+
+        Assert.Equal(1L, Query("SELECT COUNT(*) FROM Schema_Version", location))
+        Assert.Equal("1.3", Query("SELECT Version FROM Schema_Version", location))
+        Assert.Equal("Blue Pot", Query("SELECT Desc1 FROM Inventory WHERE ListID = 'I1'", location))
+        Assert.True(IO.File.Exists(location & "GalviBexOld.db"))
+    End Sub
+
+    <Fact>
+    Public Sub CurrentDatabaseIsKeptUnderACommaCulture()
+        Reset()
+        Dim path As String = GalviBex.APP_Common.AppDataPath
+        GalviBex.APP_Config.CreateDatabase(path & "GalviBex.db")
+
+        InCommaCulture(Sub() GalviBex.APP_Config.TestDatabaseConnection(path))
+
+        Assert.False(IO.File.Exists(path & "GalviBexOld.db"))
+    End Sub
+
 End Class

@@ -25,8 +25,8 @@ Module TestSupport
         Next
     End Sub
 
-    Public Function Query(ByVal sql As String) As Object
-        Using conn As New SQLiteConnection("Data Source=" & GalviBex.APP_Common.AppDataPath & "GalviBex.db")
+    Public Function Query(ByVal sql As String, Optional ByVal folder As String = Nothing) As Object
+        Using conn As New SQLiteConnection("Data Source=" & If(folder, GalviBex.APP_Common.AppDataPath) & "GalviBex.db")
             conn.Open()
             Using command As New SQLiteCommand(sql, conn)
                 Return command.ExecuteScalar()
@@ -58,6 +58,17 @@ Module TestSupport
         store.Entities(4).Lines.Add(Entity(POSSchemaType.AccountsPayableBill, "ListID", "I2", "Qty", 1))
         Return store
     End Function
+
+    ''' <summary>Runs the action under a culture whose decimal separator is a comma.</summary>
+    Public Sub InCommaCulture(ByVal action As Action)
+        Dim original As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("fr-FR")
+        Try
+            action()
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = original
+        End Try
+    End Sub
 
     ''' <summary>What the action writes to standard output.</summary>
     Public Function Output(ByVal action As Action) As String
