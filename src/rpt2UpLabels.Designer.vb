@@ -54,7 +54,7 @@ Partial Class rpt2UpLabels
         '
         'Barcode1
         '
-        Me.Barcode1.CaptionPosition = GrapeCity.ActiveReports.SectionReportModel.BarCodeCaptionPosition.BottomCenter
+        Me.Barcode1.CaptionPosition = GrapeCity.ActiveReports.SectionReportModel.BarCodeCaptionPosition.Below
         Me.Barcode1.CheckSumEnabled = False
         Me.Barcode1.DataField = "ItemNumber"
         Me.Barcode1.Font = New System.Drawing.Font("Courier New", 8.0!)

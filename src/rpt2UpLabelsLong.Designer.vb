@@ -4,6 +4,7 @@ Partial Public Class rpt2UpLabelsLong
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            If LocImage IsNot Nothing Then LocImage.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub

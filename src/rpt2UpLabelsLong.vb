@@ -46,6 +46,6 @@ Public Class rpt2UpLabelsLong
         lblYear.Text = String.Format("{0}BZ", Now.Year)
 
         'Set the price hidden stuff.
-        lblPriceHidden.Text = CDbl(DataLayer().Fields("Price3").Value).ToString.Replace(".", String.Empty)
+        lblPriceHidden.Text = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0.00}", DataLayer().Fields("Price3").Value).Replace(".", String.Empty)
     End Sub
 End Class

@@ -59,8 +59,10 @@ Public Class rptBottleLabel
 
             If stringWidth >= TextBoxWidth Then
                 ' Drop one point per pass, e.g. 44.25, 43.25, 42.25, until the measured text is
-                ' narrower than the limit.
+                ' narrower than the limit. The larger font is released once replaced.
+                Dim LargerFont As Drawing.Font = Me.CurrentPage.Font
                 Me.CurrentPage.Font = New Drawing.Font(Me.CurrentPage.Font.FontFamily.Name, Me.CurrentPage.Font.Size - 1, Me.CurrentPage.Font.Style, Me.CurrentPage.Font.Unit, Me.CurrentPage.Font.GdiCharSet, Me.CurrentPage.Font.GdiVerticalFont)
+                LargerFont.Dispose()
             Else
                 Exit While
             End If

@@ -6,6 +6,7 @@ Public Class rptPostCard
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            If LocImage IsNot Nothing Then LocImage.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -57,6 +58,8 @@ Public Class rptPostCard
 
             Dim image1string As String
             Dim SID As String = DataLayer.Fields.Item("SID").Value
+            ' The previous card's photo is released so it doesn't print on this one.
+            If Picture2.Image IsNot Nothing Then Picture2.Image.Dispose() : Picture2.Image = Nothing
             ' Entries are base64 image strings keyed by the row's SID value.
             If ImageCollection.Contains(SID) Then
                 image1string = ImageCollection.Item(SID)

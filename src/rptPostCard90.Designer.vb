@@ -5,6 +5,7 @@ Partial Public Class rptPostCard90
   'Component overrides dispose to clean up the component list.
   Protected Overrides Sub Dispose(ByVal disposing As Boolean)
     If disposing Then
+      If LocImage IsNot Nothing Then LocImage.Dispose()
     End If
     MyBase.Dispose(disposing)
   End Sub

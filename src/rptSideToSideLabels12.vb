@@ -9,6 +9,7 @@ Public Class rptSideToSideLabels12
 
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            If LocImage IsNot Nothing Then LocImage.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -79,7 +80,7 @@ Public Class rptSideToSideLabels12
         Me.Barcode2.QuietZoneLeft = 0!
         Me.Barcode2.QuietZoneRight = 0!
         Me.Barcode2.QuietZoneTop = 0!
-        Me.Barcode2.Rotation = GrapeCity.ActiveReports.SectionReportModel.Rotation.Rotate180Degrees
+        Me.Barcode2.Rotation = GrapeCity.ActiveReports.SectionReportModel.Rotation.Rotate90Degrees
         Me.Barcode2.Style = GrapeCity.ActiveReports.SectionReportModel.BarCodeStyle.Code39
         Me.Barcode2.Text = "Barcode1"
         Me.Barcode2.Top = 8.312!
@@ -282,9 +283,9 @@ Public Class rptSideToSideLabels12
             Me.Picture1.Image = LocImage
         End If
         lblYear.Text = String.Format("{0}BZ", Now.Year)
-        ' Price3 goes through Double, so trailing zeros drop before the point is removed: 21.50
-        ' prints "215" and 20 prints "20". A null Price3 makes CDbl throw.
-        Dim StringPrice = CDbl(Me.DataLayer().Fields("Price3").Value).ToString.Replace(".", String.Empty)
+        ' Price3 with two decimals and the point removed: 21.50 prints "2150" and 20 prints "2000". A
+        ' null Price3 prints nothing.
+        Dim StringPrice = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0.00}", Me.DataLayer().Fields("Price3").Value).Replace(".", String.Empty)
         lblPriceHidden.Text = StringPrice
 
 

@@ -10,6 +10,7 @@ Partial Public Class rptSideToSideLabels3
 
 	Protected Overrides Sub Dispose(ByVal disposing As Boolean)
 		If disposing Then
+			If LocImage IsNot Nothing Then LocImage.Dispose()
 		End If
 		MyBase.Dispose(disposing)
 	End Sub

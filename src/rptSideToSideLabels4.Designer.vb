@@ -9,6 +9,7 @@ Partial Class rptSideToSideLabels4
 
     Protected Overloads Overrides Sub Dispose(ByVal disposing As Boolean)
         If disposing Then
+            If LocImage IsNot Nothing Then LocImage.Dispose()
         End If
         MyBase.Dispose(disposing)
     End Sub
@@ -63,7 +64,7 @@ Partial Class rptSideToSideLabels4
         '
         'Barcode1
         '
-        Me.Barcode1.CaptionPosition = GrapeCity.ActiveReports.SectionReportModel.BarCodeCaptionPosition.BottomCenter
+        Me.Barcode1.CaptionPosition = GrapeCity.ActiveReports.SectionReportModel.BarCodeCaptionPosition.Below
         Me.Barcode1.CheckSumEnabled = False
         Me.Barcode1.DataField = "ItemNumber"
         Me.Barcode1.Font = New System.Drawing.Font("Courier New", 8.0!)

@@ -72,7 +72,7 @@ Public Class rptTieLabel
         Me.Barcode2.QuietZoneLeft = 0!
         Me.Barcode2.QuietZoneRight = 0!
         Me.Barcode2.QuietZoneTop = 0!
-        Me.Barcode2.Rotation = GrapeCity.ActiveReports.SectionReportModel.Rotation.Rotate180Degrees
+        Me.Barcode2.Rotation = GrapeCity.ActiveReports.SectionReportModel.Rotation.Rotate270Degrees
         Me.Barcode2.Style = GrapeCity.ActiveReports.SectionReportModel.BarCodeStyle.Code_25_intlv
         Me.Barcode2.Text = "000123"
         Me.Barcode2.Top = 0.12!

@@ -31,6 +31,18 @@ Public Class SelectItemsTests
     End Sub
 
     <Fact>
+    Public Sub HiddenPriceCodeHasEveryDigitUnderACommaCulture()
+        Reset("FirstRun", "False", "LastPrintedLabel", "rptSideToSideLabels12")
+        Dim service As PosHost.StoreService = TestStore()
+        service.Entities(2).Fields("Price3") = 21.5
+
+        Dim text As String = Nothing
+        InCommaCulture(Sub() text = Printed(Opened(New frmSelectItems(service.Entities(2), service))))
+
+        Assert.Contains("lblPriceHidden: 2150", text)
+    End Sub
+
+    <Fact>
     Public Sub VoucherLinesArePrintedOncePerUnitOrOncePerLine()
         Reset("FirstRun", "False", "LastPrintedLabel", "rptBasicTag")
         Dim service As PosHost.StoreService = TestStore()

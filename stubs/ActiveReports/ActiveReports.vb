@@ -252,10 +252,10 @@ Namespace SectionReportModel
     Public Enum BarCodeCaptionPosition
         Above
         Below
-        BottomCenter
     End Enum
 
     Public Enum Rotation
+        Rotate90Degrees
         Rotate180Degrees
         Rotate270Degrees
     End Enum
