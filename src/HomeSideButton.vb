@@ -103,6 +103,7 @@ Public Class HomeSideButton
                     Try
                         Dim input As New frmSetupInterview
                         input.ShowDialog()
+                        input.Dispose()
 
                     Catch ex As Exception
                         MsgBox("Ability - HomeSideButton: " & ex.Message)

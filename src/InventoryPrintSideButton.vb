@@ -53,6 +53,7 @@ Public Class InventoryPrintSideButton
                     Try
                         Dim input As New frmSelectItems(APP_Globals._SelectedItemListEntity, Me._service)
                     input.ShowDialog()
+                    input.Dispose()
 
                     Catch ex As Exception
                         MsgBox("Ability InventoryPrintSideButton: " & ex.Message)

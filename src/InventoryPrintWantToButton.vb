@@ -44,6 +44,7 @@ Public Class InventoryPrintWantToButton
                     Try
                         Dim ScanManager As New frmSelectItems(_SelectedItemListEntity, _service)
                         ScanManager.ShowDialog()
+                        ScanManager.Dispose()
                     Catch ex As Exception
                         MsgBox("Zenlenix InventoryPrintWantToButton: " & ex.Message)
                     End Try

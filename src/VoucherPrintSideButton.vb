@@ -44,6 +44,7 @@ Public Class VoucherPrintSideButton
                     Try
                         Dim ScanManager As New frmSelectItems(_VoucherEntity, _service, POSArea.Accounting)
                         ScanManager.ShowDialog()
+                        ScanManager.Dispose()
                     Catch ex As Exception
                         MsgBox("Zenlenix VoucherPrintSideButton: " & ex.Message)
                     End Try

@@ -44,6 +44,7 @@ Public Class VoucherPrintWantToButton
                     Try
                         Dim ScanManager As New frmSelectItems(_VoucherEntity, _service, POSArea.Accounting)
                         ScanManager.ShowDialog()
+                        ScanManager.Dispose()
                     Catch ex As Exception
                         MsgBox("Zenlenix VoucherPrintWantToButton: " & ex.Message)
                     End Try

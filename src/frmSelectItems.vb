@@ -44,6 +44,7 @@ Public Class frmSelectItems
         If CBool(APP_Config.getAppSetting("FirstRun")) Then
             Dim setup As New frmSetupInterview
             setup.ShowDialog()
+            setup.Dispose()
         End If
 
         _DataLocation = APP_Config.getAppSetting("DataLocation")
