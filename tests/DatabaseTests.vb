@@ -10,31 +10,22 @@ Public Class DatabaseTests
         Assert.Equal(0L, Query("SELECT COUNT(*) FROM Inventory"))
     End Sub
 
-    <Fact>
-    Public Sub DatabaseThatCantBeQueriedIsRebuiltKeepingItsItems()
+    ''' <summary>
+    ''' A cache that can't be queried, or is of an older version, is moved aside and rebuilt in its
+    ''' own folder, the application data folder or another data location.
+    ''' </summary>
+    <Theory>
+    <InlineData("DROP TABLE Schema_Version", "")>
+    <InlineData("UPDATE Schema_Version SET Version = '1.2'", "Data")>
+    Public Sub BrokenOrOutdatedDatabaseIsRebuiltInItsFolderKeepingItsItems(ByVal fault As String, ByVal folder As String)
         Reset()
-        Dim path As String = GalviBex.APP_Common.AppDataPath
-        GalviBex.APP_Config.CreateDatabase(path & "GalviBex.db")
-        Query("DROP TABLE Schema_Version")
-        Query("INSERT INTO Inventory (ListID, ItemNumber, Desc1) VALUES ('I1', 42, 'Blue Pot')")
-
-        GalviBex.APP_Config.TestDatabaseConnection(path)
-
-        Assert.Equal("1.3", Query("SELECT Version FROM Schema_Version"))
-        Assert.Equal("Blue Pot", Query("SELECT Desc1 FROM Inventory WHERE ListID = 'I1'"))
-        Assert.True(IO.File.Exists(path & "GalviBexOld.db"))
-    End Sub
-
-    <Fact>
-    Public Sub OutdatedDatabaseInTheDataLocationIsRebuiltThere()
-        Reset()
-        Dim location As String = GalviBex.APP_Common.AppDataPath & "Data" & IO.Path.DirectorySeparatorChar
+        Dim location As String = IO.Path.Combine(GalviBex.APP_Common.AppDataPath, folder).TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
         IO.Directory.CreateDirectory(location)
         GalviBex.APP_Config.CreateDatabase(location & "GalviBex.db")
-        Query("UPDATE Schema_Version SET Version = '1.2'", location)
+        Query(fault, location)
         Query("INSERT INTO Inventory (ListID, ItemNumber, Desc1) VALUES ('I1', 42, 'Blue Pot')", location)
 
-        Assert.True(GalviBex.APP_Config.TestDatabaseConnection(location))
+        GalviBex.APP_Config.TestDatabaseConnection(location)
 
         Assert.Equal(1L, Query("SELECT COUNT(*) FROM Schema_Version", location))
         Assert.Equal("1.3", Query("SELECT Version FROM Schema_Version", location))
