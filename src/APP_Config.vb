@@ -223,7 +223,7 @@ Module APP_Config
                 myReader.Close()
                 command.Dispose()
                 conn.Close()
-                conn.Dispose()  'W#1665844,W#1682772
+                conn.Dispose()
             Else
                 CreateDatabase(LocalDataBaseLoc & DatabaseFileName)
             End If
@@ -241,7 +241,7 @@ Module APP_Config
             'databases was bad, so rename old one, create new one, and update new one
             If command IsNot Nothing Then command.Dispose()
             ' conn.State is nonzero for any state other than Closed.
-            If conn IsNot Nothing AndAlso conn.State Then conn.Close() : conn.Dispose()    'W#1665844,W#1682772
+            If conn IsNot Nothing AndAlso conn.State Then conn.Close() : conn.Dispose()
 
             APP_Common.WriteLog(" ---Common.TestDataBaseConnection() --- Calling Create Database Function ---" & ex.Message, POSLoggerSeverity.Info)
 
@@ -322,7 +322,7 @@ Module APP_Config
 
         command.Dispose()
         conn.Close()
-        conn.Dispose()  'W#1665844,W#1682772
+        conn.Dispose()
 
         Return True
     End Function

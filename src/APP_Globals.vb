@@ -16,5 +16,5 @@ Module APP_Globals
     ''' <summary>
     ''' Five slots, indexes 0 to 4.
     ''' </summary>
-    Public UDFName(4) As String 'W#1632069
+    Public UDFName(4) As String
 End Module
