@@ -88,7 +88,7 @@ Partial Public Class rptPostCard
         Me.Shape1.Height = 1.489!
         Me.Shape1.Left = 0.656!
         Me.Shape1.Name = "Shape1"
-        Me.Shape1.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(CType(9.999999!, Single))
+        Me.Shape1.RoundingRadius = New GrapeCity.ActiveReports.Controls.CornersRadius(9.999999!)
         Me.Shape1.Top = 1.336!
         Me.Shape1.Width = 4.25!
         '

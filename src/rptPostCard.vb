@@ -32,8 +32,7 @@ Public Class rptPostCard
             ' A missing or unreadable logo file is ignored here, which leaves LocImage Nothing so
             ' cards print without a logo.
             Try
-                Dim Locbitmap As New Drawing.Bitmap(APP_Config.getAppSetting("LogoLocation"))
-                LocImage = Locbitmap
+                LocImage = New Drawing.Bitmap(APP_Config.getAppSetting("LogoLocation"))
             Catch ex As Exception
 
             End Try
@@ -56,14 +55,12 @@ Public Class rptPostCard
             txtPrice2.Text = Me.DataLayer.Fields.Item("Price2").Value
             txtPrice3.Text = Me.DataLayer.Fields.Item("Price3").Value
 
-            Dim image1string As String
             Dim SID As String = DataLayer.Fields.Item("SID").Value
             ' The previous card's photo is released so it doesn't print on this one.
             If Picture2.Image IsNot Nothing Then Picture2.Image.Dispose() : Picture2.Image = Nothing
             ' Entries are base64 image strings keyed by the row's SID value.
             If ImageCollection.Contains(SID) Then
-                image1string = ImageCollection.Item(SID)
-                Dim Photoimage As System.Drawing.Image = stringToImage(image1string)
+                Dim Photoimage As System.Drawing.Image = stringToImage(ImageCollection.Item(SID))
                 If Photoimage IsNot Nothing Then
                     Picture2.Image = Photoimage
                 End If

@@ -77,9 +77,6 @@ Public Class rptPostCard90
       lblPriceValue2.Text = DataLayer.Fields("Price2").Value
       lblPriceValue3.Text = DataLayer.Fields("Price3").Value
 
-      Dim strImage As String
-      Dim tmpImage As Image
-
       ' Clearing Picture2 keeps the previous card's picture from carrying over to this one.
       If DataLayer.Fields("SID").Value Is DBNull.Value Then
         Picture2.Image = Nothing
@@ -90,9 +87,7 @@ Public Class rptPostCard90
 
         ' Keys are SID strings and values are Base64 image text.
         If ImageCollection.Contains(TestStr) Then
-          strImage = ImageCollection.Item(TestStr)
-          tmpImage = Me.stringToImage(strImage)
-          Picture2.Image = tmpImage
+          Picture2.Image = Me.stringToImage(ImageCollection.Item(TestStr))
         Else
           Picture2.Image = Nothing
         End If

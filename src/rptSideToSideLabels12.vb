@@ -270,8 +270,7 @@ Public Class rptSideToSideLabels12
         ' If the logo file is missing or unreadable, LocImage stays Nothing and labels print
         ' without a logo.
         Try
-            Dim bmpg As New Bitmap(APP_Config.getAppSetting("LogoLocation"))
-            LocImage = bmpg
+            LocImage = New Bitmap(APP_Config.getAppSetting("LogoLocation"))
         Catch ex As Exception
 
         End Try
@@ -285,8 +284,7 @@ Public Class rptSideToSideLabels12
         lblYear.Text = String.Format("{0}BZ", Now.Year)
         ' Price3 with two decimals and the point removed: 21.50 prints "2150" and 20 prints "2000". A
         ' null Price3 prints nothing.
-        Dim StringPrice = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0.00}", Me.DataLayer().Fields("Price3").Value).Replace(".", String.Empty)
-        lblPriceHidden.Text = StringPrice
+        lblPriceHidden.Text = String.Format(Globalization.CultureInfo.InvariantCulture, "{0:0.00}", Me.DataLayer().Fields("Price3").Value).Replace(".", String.Empty)
 
 
     End Sub

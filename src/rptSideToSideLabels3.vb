@@ -23,8 +23,7 @@ Public Class rptSideToSideLabels3
 
         ' If the logo can't be loaded, LocImage stays Nothing and labels print with no picture.
         Try
-            Dim imgLogo As New System.Drawing.Bitmap(getAppSetting("LogoLocation"))
-            LocImage = imgLogo
+            LocImage = New System.Drawing.Bitmap(getAppSetting("LogoLocation"))
         Catch ex As Exception
 
         End Try

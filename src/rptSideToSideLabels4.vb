@@ -30,8 +30,7 @@ Public Class rptSideToSideLabels4
 
         ' A missing or unreadable logo is ignored and labels print without it.
         Try
-            Dim img As Bitmap = New Bitmap(APP_Config.getAppSetting("LogoLocation"))
-            LocImage = img
+            LocImage = New Bitmap(APP_Config.getAppSetting("LogoLocation"))
 
         Catch ex As Exception
         End Try

@@ -64,7 +64,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblTearOffName
         '
-        Me.lblTearOffName.Angle = CType(900, Short)
+        Me.lblTearOffName.Angle = 900
         Me.lblTearOffName.DataField = "Desc1"
         Me.lblTearOffName.Height = 1.133F
         Me.lblTearOffName.HyperLink = Nothing
@@ -77,7 +77,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblTearOffPrice
         '
-        Me.lblTearOffPrice.Angle = CType(900, Short)
+        Me.lblTearOffPrice.Angle = 900
         Me.lblTearOffPrice.DataField = "Price"
         Me.lblTearOffPrice.Height = 0.6090004F
         Me.lblTearOffPrice.HyperLink = Nothing
@@ -90,7 +90,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblName
         '
-        Me.lblName.Angle = CType(900, Short)
+        Me.lblName.Angle = 900
         Me.lblName.DataField = "Desc1"
         Me.lblName.Height = 3.627F
         Me.lblName.HyperLink = Nothing
@@ -104,7 +104,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblPrice
         '
-        Me.lblPrice.Angle = CType(900, Short)
+        Me.lblPrice.Angle = 900
         Me.lblPrice.DataField = "Price"
         Me.lblPrice.Height = 1.074F
         Me.lblPrice.HyperLink = Nothing
@@ -153,7 +153,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblBarcode1Text
         '
-        Me.lblBarcode1Text.Angle = CType(900, Short)
+        Me.lblBarcode1Text.Angle = 900
         Me.lblBarcode1Text.DataField = "ItemNumber"
         Me.lblBarcode1Text.Height = 1.073999F
         Me.lblBarcode1Text.HyperLink = Nothing
@@ -166,7 +166,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblBarcode2Text
         '
-        Me.lblBarcode2Text.Angle = CType(900, Short)
+        Me.lblBarcode2Text.Angle = 900
         Me.lblBarcode2Text.DataField = "ItemNumber"
         Me.lblBarcode2Text.Height = 1.517F
         Me.lblBarcode2Text.HyperLink = Nothing
@@ -179,7 +179,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblCompanyName
         '
-        Me.lblCompanyName.Angle = CType(900, Short)
+        Me.lblCompanyName.Angle = 900
         Me.lblCompanyName.Height = 2.251F
         Me.lblCompanyName.HyperLink = Nothing
         Me.lblCompanyName.Left = 0.06400001F
@@ -191,7 +191,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblALU
         '
-        Me.lblALU.Angle = CType(900, Short)
+        Me.lblALU.Angle = 900
         Me.lblALU.DataField = "ALU"
         Me.lblALU.Height = 2.096F
         Me.lblALU.HyperLink = Nothing
@@ -204,7 +204,7 @@ Partial Class rptSideToSideLabels6
         '
         'Label25
         '
-        Me.Label25.Angle = CType(900, Short)
+        Me.Label25.Angle = 900
         Me.Label25.DataField = "ALU"
         Me.Label25.Height = 1.133F
         Me.Label25.HyperLink = Nothing
@@ -217,7 +217,7 @@ Partial Class rptSideToSideLabels6
         '
         'lblWebAddress
         '
-        Me.lblWebAddress.Angle = CType(900, Short)
+        Me.lblWebAddress.Angle = 900
         Me.lblWebAddress.Height = 2.25F
         Me.lblWebAddress.HyperLink = Nothing
         Me.lblWebAddress.Left = 0.307F

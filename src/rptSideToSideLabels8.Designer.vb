@@ -70,10 +70,10 @@ Partial Public Class rptSideToSideLabels8
         Me.Barcode1.Height = 0.32!
         Me.Barcode1.Left = 2.964!
         Me.Barcode1.Name = "Barcode1"
-        Me.Barcode1.QuietZoneBottom = CType(0!, Single)
-        Me.Barcode1.QuietZoneLeft = CType(0!, Single)
-        Me.Barcode1.QuietZoneRight = CType(0!, Single)
-        Me.Barcode1.QuietZoneTop = CType(0!, Single)
+        Me.Barcode1.QuietZoneBottom = 0!
+        Me.Barcode1.QuietZoneLeft = 0!
+        Me.Barcode1.QuietZoneRight = 0!
+        Me.Barcode1.QuietZoneTop = 0!
         Me.Barcode1.Style = GrapeCity.ActiveReports.SectionReportModel.BarCodeStyle.Code_128_B
         Me.Barcode1.Text = "Barcode1"
         Me.Barcode1.Top = 0.478!

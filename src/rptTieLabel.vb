@@ -194,7 +194,7 @@ Public Class rptTieLabel
 
         End If
 
-        locCompanyName = CStr(APP_Config.getAppSetting("CompanyName")) 'Assign Company Name from config to vb.net variable
+        locCompanyName = APP_Config.getAppSetting("CompanyName") 'Assign Company Name from config to vb.net variable
 
     End Sub
 
