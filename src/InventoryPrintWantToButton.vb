@@ -42,9 +42,9 @@ Public Class InventoryPrintWantToButton
             If APP_Globals.LicenceIsValid = True Then
                 If Not _service Is Nothing Then
                     Try
-                        Dim ScanManager As New frmSelectItems(_SelectedItemListEntity, _service)
-                        ScanManager.ShowDialog()
-                        ScanManager.Dispose()
+                        Dim input As New frmSelectItems(_SelectedItemListEntity, _service)
+                        input.ShowDialog()
+                        input.Dispose()
                     Catch ex As Exception
                         MsgBox("Zenlenix InventoryPrintWantToButton: " & ex.Message)
                     End Try

@@ -42,9 +42,9 @@ Public Class VoucherPrintWantToButton
             If APP_Globals.LicenceIsValid = True Then
                 If Not _VoucherEntity Is Nothing Then
                     Try
-                        Dim ScanManager As New frmSelectItems(_VoucherEntity, _service, POSArea.Accounting)
-                        ScanManager.ShowDialog()
-                        ScanManager.Dispose()
+                        Dim input As New frmSelectItems(_VoucherEntity, _service, POSArea.Accounting)
+                        input.ShowDialog()
+                        input.Dispose()
                     Catch ex As Exception
                         MsgBox("Zenlenix VoucherPrintWantToButton: " & ex.Message)
                     End Try

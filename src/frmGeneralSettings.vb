@@ -56,15 +56,15 @@ Public Class frmGeneralSettings
     End Function
 
     Private Sub cmdDataLocationBrowse_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdDataLocationBrowse.Click
-        Dim fClient As New FolderBrowserDialog
+        Dim FolderBrowse As New FolderBrowserDialog
         ' Browsing is limited to the common application data folder and below.
-        fClient.RootFolder = Environment.SpecialFolder.CommonApplicationData
-        fClient.ShowNewFolderButton = True
-        fClient.Description = "Choose Database Folder Location"
-        Dim browseresult As DialogResult = fClient.ShowDialog
+        FolderBrowse.RootFolder = Environment.SpecialFolder.CommonApplicationData
+        FolderBrowse.ShowNewFolderButton = True
+        FolderBrowse.Description = "Choose Database Folder Location"
+        Dim browseresult As DialogResult = FolderBrowse.ShowDialog
 
         If browseresult = Windows.Forms.DialogResult.OK Then
-            txtDataLocation.Text = fClient.SelectedPath.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
+            txtDataLocation.Text = FolderBrowse.SelectedPath.TrimEnd(IO.Path.DirectorySeparatorChar) & IO.Path.DirectorySeparatorChar
         End If
 
     End Sub

@@ -4,7 +4,7 @@ Public Class rpt2UpLabels
 
     Dim locCompanyName As String
 
-    Private Sub rptSideBySideLabels_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub rpt2UpLabels_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         'ALTER THIS SECTION TO ALTER LABEL LAYOUT
 
         'Set report template's page margins

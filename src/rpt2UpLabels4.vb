@@ -131,7 +131,7 @@ Public Class rpt2UpLabels4
     Private WithEvents lblItemSize As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents Barcode1 As GrapeCity.ActiveReports.SectionReportModel.Barcode
 
-    Private Sub rptSideBySideLabels_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub rpt2UpLabels4_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         Me.PageSettings.Margins.Left = 0
         Me.PageSettings.Margins.Right = 0
         Me.PageSettings.Margins.Top = 0

@@ -6,7 +6,7 @@ Imports GrapeCity.ActiveReports.SectionReportModel
 Public Class rpt2UpLabelsLong
     Private LocImage As Image
 
-    Private Sub rptSideBySideLabels_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub rpt2UpLabelsLong_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         PageSettings.Margins.Left = 0.05F
         PageSettings.Margins.Right = 0.05F
         PageSettings.Margins.Top = 0.0F

@@ -18,7 +18,7 @@ Public Class rptPostCard90
 
   End Sub
 
-  Private Sub rptPostCard_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+  Private Sub rptPostCard90_ReportStart(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.ReportStart
     Try
 
       'take action if configured.
@@ -81,13 +81,13 @@ Public Class rptPostCard90
       If DataLayer.Fields("SID").Value Is DBNull.Value Then
         Picture2.Image = Nothing
       Else
-        Dim TestStr As String
+        Dim SID As String
 
-        TestStr = DataLayer.Fields("SID").Value
+        SID = DataLayer.Fields("SID").Value
 
         ' Keys are SID strings and values are Base64 image text.
-        If ImageCollection.Contains(TestStr) Then
-          Picture2.Image = Me.stringToImage(ImageCollection.Item(TestStr))
+        If ImageCollection.Contains(SID) Then
+          Picture2.Image = Me.stringToImage(ImageCollection.Item(SID))
         Else
           Picture2.Image = Nothing
         End If

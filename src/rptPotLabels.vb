@@ -104,7 +104,7 @@ Public Class rptPotLabels
     Private WithEvents Barcode1 As GrapeCity.ActiveReports.SectionReportModel.Barcode
     Private WithEvents Label1 As GrapeCity.ActiveReports.SectionReportModel.Label
 
-    Private Sub rptNurserySpike_ReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
+    Private Sub rptPotLabels_ReportStart(sender As Object, e As System.EventArgs) Handles Me.ReportStart
         Me.PageSettings.Margins.Left = 0.1
         Me.PageSettings.Margins.Right = 0.1
         Me.PageSettings.Margins.Top = 0.0

@@ -1,6 +1,6 @@
 Public Class rptPotLabels7
 
-    Private Sub rptNurserySpike_ReportStart(sender As Object, e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub rptPotLabels7_ReportStart(sender As Object, e As System.EventArgs) Handles MyBase.ReportStart
         ' The two 0.1 inch side margins plus the 2.84375 inch print width take 3.04375 inches,
         ' within the 4.9 inch custom width.
         Me.PageSettings.Margins.Left = 0.1

@@ -2,7 +2,7 @@ Imports System.Drawing.Printing
 Imports GrapeCity.ActiveReports
 
 Partial Public Class rptSideToSideLabels1
-    Private Sub NewActiveReport1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub rptSideToSideLabels1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         ' Page Size
         Me.PageSettings.Margins.Left = 0.05
         Me.PageSettings.Margins.Right = 0.05

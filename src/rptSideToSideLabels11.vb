@@ -1,5 +1,5 @@
 Public Class rptSideToSideLabels11
-    Private Sub NewActiveReport1_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
+    Private Sub rptSideToSideLabels11_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         ' Zero margins let the 3.9 inch custom paper hold the 3.9 inch print width exactly.
         Me.PageSettings.Margins.Left = 0
         Me.PageSettings.Margins.Right = 0

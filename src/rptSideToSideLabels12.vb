@@ -249,7 +249,7 @@ Public Class rptSideToSideLabels12
     Private WithEvents lblPriceHidden As GrapeCity.ActiveReports.SectionReportModel.Label
     Private WithEvents lblYear As GrapeCity.ActiveReports.SectionReportModel.Label
 
-    Private Sub NewActiveReport1_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub rptSideToSideLabels12_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         ' Zero margins let the 4.95-inch print width fill the custom paper.
         Me.PageSettings.Margins.Left = 0
         Me.PageSettings.Margins.Right = 0

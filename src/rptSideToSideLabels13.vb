@@ -1,7 +1,7 @@
 Imports GrapeCity.ActiveReports
 
 Public Class rptSideToSideLabels13
-    Private Sub NewActiveReport13_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub rptSideToSideLabels13_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
         PageSettings.Margins.Left = 0.05
         PageSettings.Margins.Right = 0.05
         PageSettings.Margins.Top = 0

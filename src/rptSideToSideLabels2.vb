@@ -208,7 +208,7 @@ Public Class rptSideToSideLabels2
     ' ------------------------------------------------------------------------------
     ' Report Methods - 
     ' ------------------------------------------------------------------------------
-    Private Sub rptNurseryLabels2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub rptSideToSideLabels2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         ' setup top-bottom margins to zero, because our label stock has it's own padding
         Me.PageSettings.Margins.Left = 0.05

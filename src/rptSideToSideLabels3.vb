@@ -5,7 +5,7 @@ Public Class rptSideToSideLabels3
     Dim LocImage As Drawing.Image
 #End Region
 
-    Private Sub rptNurseryLabels3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
+    Private Sub rptSideToSideLabels3_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.ReportStart
         Me.PageSettings.Margins.Left = 0.05
         Me.PageSettings.Margins.Right = 0.05
         Me.PageSettings.Margins.Top = 0

@@ -8,7 +8,7 @@ Public Class rptSideToSideLabels6
 		InitializeComponent()
 	End Sub
 
-	Private Sub rptSideToSideLabels5_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+	Private Sub rptSideToSideLabels6_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 		' Zero margins leave the whole page width for the 3.92-inch, four-column print area.
 		Me.PageSettings.Margins.Left = 0
 		Me.PageSettings.Margins.Right = 0

@@ -1,7 +1,7 @@
 Imports GrapeCity.ActiveReports
 
 Public Class rptTearOffPotLabels
-    Private Sub rptPotLabels2_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
+    Private Sub rptTearOffPotLabels_ReportStart(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.ReportStart
 
         PageSettings.Margins.Left = 0
         PageSettings.Margins.Right = 0

@@ -176,7 +176,7 @@ Public Class rptTieLabel
         MyBase.Dispose(disposing)
     End Sub
 
-    Private Sub rptBasicTag_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
+    Private Sub rptTieLabel_ReportStart(sender As Object, e As EventArgs) Handles Me.ReportStart
         Me.PageSettings.Margins.Left = 0.05F
         Me.PageSettings.Margins.Right = 0.05F
         Me.PageSettings.Margins.Top = 0
