@@ -16,8 +16,8 @@ Public Class rpt2UpLabelsLong
             PageSettings.PaperKind = System.Drawing.Printing.PaperKind.Custom
 
             ' 3.3 print width plus two 0.05 margins gives 3.4; the 2.6 detail fits in 2.65.
-            PageSettings.PaperWidth = (3.4F + 0.0F)
-            PageSettings.PaperHeight = (2.65F + 0.0F)
+            PageSettings.PaperWidth = 3.4F
+            PageSettings.PaperHeight = 2.65F
 
         End If
 
