@@ -272,9 +272,6 @@ Module APP_Config
     ''' Each step has its own Try so a failed copy still lets DETACH run. Always returns True.
     ''' </summary>
     Public Function UpdateDatabase(ByVal LocalDataBaseLoc As String) As Boolean
-        Dim sqlstr As String
-
-
         Dim conn As New SQLiteConnection
         Dim command As New SQLiteCommand
 
@@ -288,8 +285,7 @@ Module APP_Config
 
         Try
             'ATTACH
-            sqlstr = "ATTACH DATABASE @OldDataPath AS OldData;"
-            command.CommandText = sqlstr
+            command.CommandText = "ATTACH DATABASE @OldDataPath AS OldData;"
             command.Parameters.AddWithValue("@OldDataPath", IO.Path.Combine(IO.Path.GetDirectoryName(LocalDataBaseLoc), "GalviBexOld.db"))
             command.ExecuteNonQuery()
         Catch ex As Exception
@@ -304,8 +300,7 @@ Module APP_Config
         ' whole statement, leaving Inventory empty.
         Try
             'Inventory
-            sqlstr = "INSERT INTO Inventory SELECT * FROM OldData.Inventory;"
-            command.CommandText = sqlstr
+            command.CommandText = "INSERT INTO Inventory SELECT * FROM OldData.Inventory;"
             command.ExecuteNonQuery()
         Catch ex As Exception
             APP_Common.WriteLog(" ---Common.UpdateDatabase Inventory() --- " & ex.Message, POSLoggerSeverity.Info)
@@ -313,8 +308,7 @@ Module APP_Config
 
         Try
             'DETACH
-            sqlstr = "DETACH DATABASE OldData;"
-            command.CommandText = sqlstr
+            command.CommandText = "DETACH DATABASE OldData;"
             command.ExecuteNonQuery()
         Catch ex As Exception
             APP_Common.WriteLog(" ---Common.UpdateDatabase DETACH() --- " & ex.Message, POSLoggerSeverity.Info)
